@@ -1,0 +1,285 @@
+Partial Class Form10
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.Button1 = New System.Windows.Forms.Button
+        Me.Button2 = New System.Windows.Forms.Button
+        Me.Button3 = New System.Windows.Forms.Button
+        Me.Button4 = New System.Windows.Forms.Button
+        Me.TextBox1 = New System.Windows.Forms.TextBox
+        Me.DataGrid1 = New System.Windows.Forms.DataGrid
+        Me.DataSet181 = New WindowsApplication13.DataSet18
+        Me.DataGrid2 = New System.Windows.Forms.DataGrid
+        Me.DataSet191 = New WindowsApplication13.DataSet19
+        Me.OleDbDataAdapter2 = New System.Data.OleDb.OleDbDataAdapter
+        Me.OleDbConnection1 = New System.Data.OleDb.OleDbConnection
+        Me.OleDbDataAdapter3 = New System.Data.OleDb.OleDbDataAdapter
+        Me.OleDbSelectCommand2 = New System.Data.OleDb.OleDbCommand
+        Me.OleDbInsertCommand2 = New System.Data.OleDb.OleDbCommand
+        Me.OleDbUpdateCommand2 = New System.Data.OleDb.OleDbCommand
+        Me.OleDbDeleteCommand2 = New System.Data.OleDb.OleDbCommand
+        Me.OleDbConnection2 = New System.Data.OleDb.OleDbConnection
+        Me.OleDbSelectCommand1 = New System.Data.OleDb.OleDbCommand
+        Me.OleDbInsertCommand1 = New System.Data.OleDb.OleDbCommand
+        Me.OleDbUpdateCommand1 = New System.Data.OleDb.OleDbCommand
+        Me.OleDbDeleteCommand1 = New System.Data.OleDb.OleDbCommand
+        CType(Me.DataGrid1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataSet181, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGrid2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataSet191, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(264, 184)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(88, 23)
+        Me.Button1.TabIndex = 0
+        Me.Button1.Text = "Sök händelse"
+        '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(152, 184)
+        Me.Button2.Name = "Button2"
+        Me.Button2.TabIndex = 1
+        Me.Button2.Text = "Spara"
+        '
+        'Button3
+        '
+        Me.Button3.Location = New System.Drawing.Point(16, 392)
+        Me.Button3.Name = "Button3"
+        Me.Button3.TabIndex = 2
+        Me.Button3.Text = "Hämta"
+        '
+        'Button4
+        '
+        Me.Button4.Location = New System.Drawing.Point(256, 392)
+        Me.Button4.Name = "Button4"
+        Me.Button4.TabIndex = 3
+        Me.Button4.Text = "Spara"
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(16, 184)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.TabIndex = 4
+        Me.TextBox1.Text = "åååå-mm-dd"
+        Me.TextBox1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'DataGrid1
+        '
+        Me.DataGrid1.DataMember = ""
+        Me.DataGrid1.DataSource = Me.DataSet181._Språkval___franska
+        Me.DataGrid1.HeaderForeColor = System.Drawing.SystemColors.ControlText
+        Me.DataGrid1.Location = New System.Drawing.Point(16, 32)
+        Me.DataGrid1.Name = "DataGrid1"
+        Me.DataGrid1.Size = New System.Drawing.Size(344, 136)
+        Me.DataGrid1.TabIndex = 5
+        '
+        'DataSet181
+        '
+        Me.DataSet181.DataSetName = "DataSet18"
+        Me.DataSet181.Locale = New System.Globalization.CultureInfo("sv-SE")
+        Me.DataSet181.Namespace = "http://www.tempuri.org/DataSet18.xsd"
+        '
+        'DataGrid2
+        '
+        Me.DataGrid2.DataMember = ""
+        Me.DataGrid2.DataSource = Me.DataSet191._Språkval___franska
+        Me.DataGrid2.HeaderForeColor = System.Drawing.SystemColors.ControlText
+        Me.DataGrid2.Location = New System.Drawing.Point(16, 232)
+        Me.DataGrid2.Name = "DataGrid2"
+        Me.DataGrid2.Size = New System.Drawing.Size(344, 144)
+        Me.DataGrid2.TabIndex = 6
+        '
+        'DataSet191
+        '
+        Me.DataSet191.DataSetName = "DataSet19"
+        Me.DataSet191.Locale = New System.Globalization.CultureInfo("sv-SE")
+        Me.DataSet191.Namespace = "http://www.tempuri.org/DataSet19.xsd"
+        '
+        'OleDbDataAdapter2
+        '
+        Me.OleDbDataAdapter2.DeleteCommand = Me.OleDbDeleteCommand2
+        Me.OleDbDataAdapter2.InsertCommand = Me.OleDbInsertCommand2
+        Me.OleDbDataAdapter2.SelectCommand = Me.OleDbSelectCommand2
+        Me.OleDbDataAdapter2.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Språkval - franska", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Datum", "Datum"), New System.Data.Common.DataColumnMapping("Händelse", "Händelse"), New System.Data.Common.DataColumnMapping("Ansvarig", "Ansvarig"), New System.Data.Common.DataColumnMapping("Löpnummer", "Löpnummer")})})
+        Me.OleDbDataAdapter2.UpdateCommand = Me.OleDbUpdateCommand2
+        '
+        'OleDbConnection1
+        '
+        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Password="""";User ID=Admin;Data Source=C:\Docum" & _
+            "ents and Settings\Erik Exempel\Mina dokument\Visual Studio Projects\WindowsA" & _
+            "pplication13\Jupiter.mdb;Mode=Share Deny None;Extended Properties="""";Jet OLEDB" & _
+            ":System database="""";Jet OLEDB:Registry Path="""";Jet OLEDB:Database Password=""" & _
+            """;Jet OLEDB:Engine Type=5;Jet OLEDB:Database Locking Mode=1;Jet OLEDB:Global Pa" & _
+            "rtial Bulk Ops=2;Jet OLEDB:Global Bulk Transactions=1;Jet OLEDB:New Database Pas" & _
+            "sword="""";Jet OLEDB:Create System Database=False;Jet OLEDB:Encrypt Database=Fal" & _
+            "se;Jet OLEDB:Don't Copy Locale on Compact=False;Jet OLEDB:Compact Without Replic" & _
+            "a Repair=False;Jet OLEDB:SFP=False"
+        '
+        'OleDbDataAdapter3
+        '
+        Me.OleDbDataAdapter3.DeleteCommand = Me.OleDbDeleteCommand1
+        Me.OleDbDataAdapter3.InsertCommand = Me.OleDbInsertCommand1
+        Me.OleDbDataAdapter3.SelectCommand = Me.OleDbSelectCommand1
+        Me.OleDbDataAdapter3.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Språkval - franska", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Datum", "Datum"), New System.Data.Common.DataColumnMapping("Händelse", "Händelse"), New System.Data.Common.DataColumnMapping("Ansvarig", "Ansvarig"), New System.Data.Common.DataColumnMapping("Löpnummer", "Löpnummer")})})
+        Me.OleDbDataAdapter3.UpdateCommand = Me.OleDbUpdateCommand1
+        '
+        'OleDbSelectCommand2
+        '
+        Me.OleDbSelectCommand2.CommandText = "SELECT Datum, Händelse, Ansvarig, Löpnummer FROM [Språkval - franska] WHERE (Datu" & _
+            "m LIKE ?) ORDER BY Datum"
+        Me.OleDbSelectCommand2.Connection = Me.OleDbConnection2
+        Me.OleDbSelectCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Datum", System.Data.OleDb.OleDbType.DBDate, 0, "Datum"))
+        '
+        'OleDbInsertCommand2
+        '
+        Me.OleDbInsertCommand2.CommandText = "INSERT INTO [Språkval - franska] (Datum, Händelse, Ansvarig) VALUES (?, ?, ?)"
+        Me.OleDbInsertCommand2.Connection = Me.OleDbConnection2
+        Me.OleDbInsertCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Datum", System.Data.OleDb.OleDbType.DBDate, 0, "Datum"))
+        Me.OleDbInsertCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Händelse", System.Data.OleDb.OleDbType.VarWChar, 50, "Händelse"))
+        Me.OleDbInsertCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Ansvarig", System.Data.OleDb.OleDbType.VarWChar, 50, "Ansvarig"))
+        '
+        'OleDbUpdateCommand2
+        '
+        Me.OleDbUpdateCommand2.CommandText = "UPDATE [Språkval - franska] SET Datum = ?, Händelse = ?, Ansvarig = ? WHERE (Lö" & _
+            "pnummer = ?) AND (Ansvarig = ? OR ? IS NULL AND Ansvarig IS NULL) AND (Datum = " & _
+            "? OR ? IS NULL AND Datum IS NULL) AND (Händelse = ? OR ? IS NULL AND Händelse IS" & _
+            " NULL)"
+        Me.OleDbUpdateCommand2.Connection = Me.OleDbConnection2
+        Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Datum", System.Data.OleDb.OleDbType.DBDate, 0, "Datum"))
+        Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Händelse", System.Data.OleDb.OleDbType.VarWChar, 50, "Händelse"))
+        Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Ansvarig", System.Data.OleDb.OleDbType.VarWChar, 50, "Ansvarig"))
+        Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Löpnummer", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(10, Byte), CType(0, Byte), "Löpnummer", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Ansvarig", System.Data.OleDb.OleDbType.VarWChar, 50, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Ansvarig", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Ansvarig1", System.Data.OleDb.OleDbType.VarWChar, 50, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Ansvarig", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Datum", System.Data.OleDb.OleDbType.DBDate, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Datum", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Datum1", System.Data.OleDb.OleDbType.DBDate, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Datum", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Händelse", System.Data.OleDb.OleDbType.VarWChar, 50, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Händelse", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Händelse1", System.Data.OleDb.OleDbType.VarWChar, 50, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Händelse", System.Data.DataRowVersion.Original, Nothing))
+        '
+        'OleDbDeleteCommand2
+        '
+        Me.OleDbDeleteCommand2.CommandText = "DELETE FROM [Språkval - franska] WHERE (Löpnummer = ?) AND (Ansvarig = ? OR ? IS" & _
+            " NULL AND Ansvarig IS NULL) AND (Datum = ? OR ? IS NULL AND Datum IS NULL) AND (" & _
+            "Händelse = ? OR ? IS NULL AND Händelse IS NULL)"
+        Me.OleDbDeleteCommand2.Connection = Me.OleDbConnection2
+        Me.OleDbDeleteCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Löpnummer", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(10, Byte), CType(0, Byte), "Löpnummer", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbDeleteCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Ansvarig", System.Data.OleDb.OleDbType.VarWChar, 50, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Ansvarig", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbDeleteCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Ansvarig1", System.Data.OleDb.OleDbType.VarWChar, 50, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Ansvarig", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbDeleteCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Datum", System.Data.OleDb.OleDbType.DBDate, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Datum", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbDeleteCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Datum1", System.Data.OleDb.OleDbType.DBDate, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Datum", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbDeleteCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Händelse", System.Data.OleDb.OleDbType.VarWChar, 50, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Händelse", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbDeleteCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Händelse1", System.Data.OleDb.OleDbType.VarWChar, 50, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Händelse", System.Data.DataRowVersion.Original, Nothing))
+        '
+        'OleDbConnection2
+        '
+        Me.OleDbConnection2.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Password="""";User ID=Admin;Data Source=C:\Progra" & _
+            "m\Exempelföretaget\Jupiter 1.0.0.3\Jupiter.mdb;Mode=Share Deny None;Extended Proper" & _
+            "ties="""";Jet OLEDB:System database="""";Jet OLEDB:Registry Path="""";Jet OLEDB:Data" & _
+            "base Password="""";Jet OLEDB:Engine Type=5;Jet OLEDB:Database Locking Mode=1;Jet " & _
+            "OLEDB:Global Partial Bulk Ops=2;Jet OLEDB:Global Bulk Transactions=1;Jet OLEDB:N" & _
+            "ew Database Password="""";Jet OLEDB:Create System Database=False;Jet OLEDB:Encryp" & _
+            "t Database=False;Jet OLEDB:Don't Copy Locale on Compact=False;Jet OLEDB:Compact " & _
+            "Without Replica Repair=False;Jet OLEDB:SFP=False"
+        '
+        'OleDbSelectCommand1
+        '
+        Me.OleDbSelectCommand1.CommandText = "SELECT Datum, Händelse, Ansvarig, Löpnummer FROM [Språkval - franska] ORDER BY Da" & _
+            "tum"
+        Me.OleDbSelectCommand1.Connection = Me.OleDbConnection2
+        '
+        'OleDbInsertCommand1
+        '
+        Me.OleDbInsertCommand1.CommandText = "INSERT INTO [Språkval - franska] (Datum, Händelse, Ansvarig) VALUES (?, ?, ?)"
+        Me.OleDbInsertCommand1.Connection = Me.OleDbConnection2
+        Me.OleDbInsertCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Datum", System.Data.OleDb.OleDbType.DBDate, 0, "Datum"))
+        Me.OleDbInsertCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Händelse", System.Data.OleDb.OleDbType.VarWChar, 50, "Händelse"))
+        Me.OleDbInsertCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Ansvarig", System.Data.OleDb.OleDbType.VarWChar, 50, "Ansvarig"))
+        '
+        'OleDbUpdateCommand1
+        '
+        Me.OleDbUpdateCommand1.CommandText = "UPDATE [Språkval - franska] SET Datum = ?, Händelse = ?, Ansvarig = ? WHERE (Lö" & _
+            "pnummer = ?) AND (Ansvarig = ? OR ? IS NULL AND Ansvarig IS NULL) AND (Datum = " & _
+            "? OR ? IS NULL AND Datum IS NULL) AND (Händelse = ? OR ? IS NULL AND Händelse IS" & _
+            " NULL)"
+        Me.OleDbUpdateCommand1.Connection = Me.OleDbConnection2
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Datum", System.Data.OleDb.OleDbType.DBDate, 0, "Datum"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Händelse", System.Data.OleDb.OleDbType.VarWChar, 50, "Händelse"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Ansvarig", System.Data.OleDb.OleDbType.VarWChar, 50, "Ansvarig"))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Löpnummer", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(10, Byte), CType(0, Byte), "Löpnummer", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Ansvarig", System.Data.OleDb.OleDbType.VarWChar, 50, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Ansvarig", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Ansvarig1", System.Data.OleDb.OleDbType.VarWChar, 50, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Ansvarig", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Datum", System.Data.OleDb.OleDbType.DBDate, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Datum", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Datum1", System.Data.OleDb.OleDbType.DBDate, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Datum", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Händelse", System.Data.OleDb.OleDbType.VarWChar, 50, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Händelse", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Händelse1", System.Data.OleDb.OleDbType.VarWChar, 50, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Händelse", System.Data.DataRowVersion.Original, Nothing))
+        '
+        'OleDbDeleteCommand1
+        '
+        Me.OleDbDeleteCommand1.CommandText = "DELETE FROM [Språkval - franska] WHERE (Löpnummer = ?) AND (Ansvarig = ? OR ? IS" & _
+            " NULL AND Ansvarig IS NULL) AND (Datum = ? OR ? IS NULL AND Datum IS NULL) AND (" & _
+            "Händelse = ? OR ? IS NULL AND Händelse IS NULL)"
+        Me.OleDbDeleteCommand1.Connection = Me.OleDbConnection2
+        Me.OleDbDeleteCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Löpnummer", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(10, Byte), CType(0, Byte), "Löpnummer", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbDeleteCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Ansvarig", System.Data.OleDb.OleDbType.VarWChar, 50, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Ansvarig", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbDeleteCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Ansvarig1", System.Data.OleDb.OleDbType.VarWChar, 50, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Ansvarig", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbDeleteCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Datum", System.Data.OleDb.OleDbType.DBDate, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Datum", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbDeleteCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Datum1", System.Data.OleDb.OleDbType.DBDate, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Datum", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbDeleteCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Händelse", System.Data.OleDb.OleDbType.VarWChar, 50, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Händelse", System.Data.DataRowVersion.Original, Nothing))
+        Me.OleDbDeleteCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Original_Händelse1", System.Data.OleDb.OleDbType.VarWChar, 50, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Händelse", System.Data.DataRowVersion.Original, Nothing))
+        '
+        'Form10
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.ClientSize = New System.Drawing.Size(376, 438)
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.DataGrid2, Me.DataGrid1, Me.TextBox1, Me.Button4, Me.Button3, Me.Button2, Me.Button1})
+        Me.Name = "Form10"
+        Me.Text = "Språkval - franska"
+        CType(Me.DataGrid1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataSet181, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGrid2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataSet191, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents DataSet181 As WindowsApplication13.DataSet18
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents OleDbConnection2 As System.Data.OleDb.OleDbConnection
+    Friend WithEvents DataGrid1 As System.Windows.Forms.DataGrid
+    Friend WithEvents DataGrid2 As System.Windows.Forms.DataGrid
+    Friend WithEvents OleDbDeleteCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDataAdapter2 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbConnection1 As System.Data.OleDb.OleDbConnection
+    Friend WithEvents OleDbUpdateCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDataAdapter3 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbInsertCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents DataSet191 As WindowsApplication13.DataSet19
+End Class

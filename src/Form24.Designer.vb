@@ -1,0 +1,53 @@
+Partial Class Form24
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    Friend WithEvents CrystalReportViewer1 As CrystalDecisions.Windows.Forms.CrystalReportViewer
+    Friend WithEvents crystalReport71 As WindowsApplication13.CrystalReport7
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.CrystalReportViewer1 = New CrystalDecisions.Windows.Forms.CrystalReportViewer
+        Me.crystalReport71 = New WindowsApplication13.CrystalReport7
+        Me.SuspendLayout()
+        '
+        'CrystalReportViewer1
+        '
+        Me.CrystalReportViewer1.ActiveViewIndex = -1
+        Me.CrystalReportViewer1.Name = "CrystalReportViewer1"
+        Me.CrystalReportViewer1.ReportSource = Me.crystalReport71
+        Me.CrystalReportViewer1.Size = New System.Drawing.Size(736, 520)
+        Me.CrystalReportViewer1.TabIndex = 0
+        '
+        'crystalReport71
+        '
+        Me.crystalReport71.PrintOptions.PaperOrientation = CrystalDecisions.Shared.PaperOrientation.DefaultPaperOrientation
+        Me.crystalReport71.PrintOptions.PaperSize = CrystalDecisions.Shared.PaperSize.DefaultPaperSize
+        Me.crystalReport71.PrintOptions.PaperSource = CrystalDecisions.Shared.PaperSource.Upper
+        Me.crystalReport71.PrintOptions.PrinterDuplex = CrystalDecisions.Shared.PrinterDuplex.Default
+        '
+        'Form24
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.ClientSize = New System.Drawing.Size(736, 518)
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.CrystalReportViewer1})
+        Me.Name = "Form24"
+        Me.Text = "Rektor 1"
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class

@@ -1,0 +1,53 @@
+Partial Class Form26
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    Friend WithEvents crystalReport91 As WindowsApplication13.CrystalReport9
+    Friend WithEvents CrystalReportViewer1 As CrystalDecisions.Windows.Forms.CrystalReportViewer
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.CrystalReportViewer1 = New CrystalDecisions.Windows.Forms.CrystalReportViewer
+        Me.crystalReport91 = New WindowsApplication13.CrystalReport9
+        Me.SuspendLayout()
+        '
+        'CrystalReportViewer1
+        '
+        Me.CrystalReportViewer1.ActiveViewIndex = -1
+        Me.CrystalReportViewer1.Name = "CrystalReportViewer1"
+        Me.CrystalReportViewer1.ReportSource = Me.crystalReport91
+        Me.CrystalReportViewer1.Size = New System.Drawing.Size(736, 504)
+        Me.CrystalReportViewer1.TabIndex = 0
+        '
+        'crystalReport91
+        '
+        Me.crystalReport91.PrintOptions.PaperOrientation = CrystalDecisions.Shared.PaperOrientation.DefaultPaperOrientation
+        Me.crystalReport91.PrintOptions.PaperSize = CrystalDecisions.Shared.PaperSize.DefaultPaperSize
+        Me.crystalReport91.PrintOptions.PaperSource = CrystalDecisions.Shared.PaperSource.Upper
+        Me.crystalReport91.PrintOptions.PrinterDuplex = CrystalDecisions.Shared.PrinterDuplex.Default
+        '
+        'Form26
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.ClientSize = New System.Drawing.Size(736, 502)
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.CrystalReportViewer1})
+        Me.Name = "Form26"
+        Me.Text = "Rektor 3"
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form30
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    Friend WithEvents CrystalReportViewer1 As CrystalDecisions.Windows.Forms.CrystalReportViewer
+    Friend WithEvents crystalReport131 As CrystalReport13
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.CrystalReportViewer1 = New CrystalDecisions.Windows.Forms.CrystalReportViewer()
+        Me.crystalReport131 = New CrystalReport13()
+        Me.SuspendLayout()
+        '
+        'CrystalReportViewer1
+        '
+        Me.CrystalReportViewer1.ActiveViewIndex = -1
+        Me.CrystalReportViewer1.Name = "CrystalReportViewer1"
+        Me.CrystalReportViewer1.ReportSource = Me.crystalReport131
+        Me.CrystalReportViewer1.Size = New System.Drawing.Size(744, 520)
+        Me.CrystalReportViewer1.TabIndex = 0
+        Me.crystalReport131.PrintOptions.PaperOrientation = CrystalDecisions.Shared.PaperOrientation.DefaultPaperOrientation
+        Me.crystalReport131.PrintOptions.PaperSize = CrystalDecisions.Shared.PaperSize.DefaultPaperSize
+        Me.crystalReport131.PrintOptions.PaperSource = CrystalDecisions.Shared.PaperSource.Upper
+        Me.crystalReport131.PrintOptions.PrinterDuplex = CrystalDecisions.Shared.PrinterDuplex.[Default]
+        '
+        'Form30
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.ClientSize = New System.Drawing.Size(744, 518)
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.CrystalReportViewer1})
+        Me.Name = "Form30"
+        Me.Text = "Språkval - spanska"
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class
