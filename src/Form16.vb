@@ -24,7 +24,7 @@ Public Class Form16
         ' A row changed in the database since the fill matches no original values, so Update
         ' throws.
         Me.OleDbDataAdapter1.Update(Me.DataSet331.Ekonomi)
-        MessageBox.Show("Almanackan är uppdaretad")
+        MessageBox.Show("Almanackan är uppdaterad")
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click

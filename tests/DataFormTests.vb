@@ -1,0 +1,82 @@
+Imports System.Data
+
+' The tests, absence, superuser, user and student forms (jobs 20, 21, 47, 49, 50).
+Public Class DataFormTests
+    Inherits FormTest
+
+    Private Shared Function Column(ByVal table As DataTable, ByVal name As String) As IEnumerable(Of Object)
+        Return table.Rows.Cast(Of DataRow)().Select(Function(r) r(name))
+    End Function
+
+    <Fact>
+    Public Sub TestsAreSearchedByClassLoadedAndSaved()
+        Sql("Jupiter", "INSERT INTO [Prov ÅK 7] (Klass, Provdatum, [Ansvarig lärare], Ämne, Sal) VALUES ('7A', '2004-05-03', 'Anna', 'Svenska', 'A1'), ('8B', '2004-05-04', 'Bo', 'Tyska', 'B2')")
+        Dim f As Form36 = Open(Of Form36)()
+        f.TextBox1.Text = "7A"
+        f.Button1.PerformClick()
+        Assert.Equal({"Svenska"}, Column(f.DataSet381.Prov_ÅK_7, "Ämne"))
+        f.DataSet381.Prov_ÅK_7.Rows(0)("Sal") = "A3"
+        Assert.Equal("proven är uppdaterade", MessageOf(Sub() f.Button2.PerformClick()))
+
+        f.Button4.PerformClick()
+        Assert.Equal(2, f.DataSet391.Prov_ÅK_7.Rows.Count)
+        f.DataSet391.Prov_ÅK_7.Rows.Add("9A", New Date(2004, 5, 5), "Cia", "Engelska", "C3")
+        Assert.Equal("proven är uppdaterade", MessageOf(Sub() f.Button3.PerformClick()))
+        Assert.Equal({"7A 2004-05-03 A3", "8B 2004-05-04 B2", "9A 2004-05-05 C3"},
+                     Sql("Jupiter", "SELECT Klass || ' ' || Provdatum || ' ' || Sal FROM [Prov ÅK 7] ORDER BY Klass"))
+    End Sub
+
+    <Fact>
+    Public Sub AbsenceIsSearchedByStudentLessonAndDate()
+        Sql("Jupiter", "INSERT INTO Frånvaro (Klass, Elev, Lektion, Datum) VALUES ('7A', 'Anna', 'Svenska', '2004-05-03'), ('7A', 'Anna', 'Tyska', '2004-05-03'), ('7A', 'Bo', 'Svenska', '2004-05-03'), ('7A', 'Anna', 'Svenska', '2004-05-04')")
+        Dim f As Form40 = Open(Of Form40)()
+        f.TextBox1.Text = "Anna"
+        f.TextBox2.Text = "Svenska"
+        f.TextBox3.Text = "2004-05-03"
+        f.Button1.PerformClick()
+        Assert.Equal({New Date(2004, 5, 3)}, Column(f.DataSet401.Frånvaro, "Datum"))
+        Assert.Equal({"Svenska"}, Column(f.DataSet401.Frånvaro, "Lektion"))
+    End Sub
+
+    <Fact>
+    Public Sub SuperuserLoginOpensAdministrationOrRefuses()
+        Sql("Jupiter", "INSERT INTO Användare (Användare, Lösen, Nivå) VALUES ('admin', 'hemligt', '1')")
+        Dim f As Form43 = Open(Of Form43)()
+        f.TextBox1.Text = "admin"
+        f.TextBox2.Text = "fel"
+        f.TextBox3.Text = "1"
+        Assert.Equal("felaktig användare eller lösen", MessageOf(Sub() f.Button1.PerformClick()))
+        Assert.Empty(Application.OpenForms.OfType(Of Form45)())
+
+        f.TextBox2.Text = "hemligt"
+        f.Button1.PerformClick()
+        Assert.Single(Application.OpenForms.OfType(Of Form45)())
+    End Sub
+
+    <Fact>
+    Public Sub UsersAreSearchedChangedAndSaved()
+        Sql("Jupiter", "INSERT INTO Användare (Användare, Lösen, Nivå) VALUES ('anna', 'a', '1'), ('bo', 'b', '2')")
+        Dim f As Form44 = Open(Of Form44)()
+        f.TextBox1.Text = "an%"
+        f.Button2.PerformClick()
+        Assert.Equal({"anna"}, Column(f.DataSet451.Användare, "Användare"))
+        f.DataSet451.Användare.Rows(0)("Lösen") = "nytt"
+        Assert.Equal("Databasen är uppdaterad med användare", MessageOf(Sub() f.Button1.PerformClick()))
+        Assert.Equal({"anna nytt", "bo b"}, Sql("Jupiter", "SELECT Användare || ' ' || Lösen FROM Användare ORDER BY Användare"))
+    End Sub
+
+    <Fact>
+    Public Sub StudentsAreSearchedLoadedAndAdded()
+        Sql("Jupiter", "INSERT INTO Elever (Elev, Klass) VALUES ('Anna', '7A'), ('Bo', '8B')")
+        Dim f As Form57 = Open(Of Form57)()
+        f.TextBox1.Text = "B%"
+        f.Button3.PerformClick()
+        Assert.Equal({"Bo"}, Column(f.DataSet501.Elever, "Elev"))
+        f.Hämta.PerformClick()
+        Assert.Equal({"Anna", "Bo"}, Column(f.DataSet501.Elever, "Elev").Distinct().OrderBy(Function(n) n))
+        f.DataSet501.Elever.Rows.Add(Nothing, "Cia", "9A")
+        Assert.Equal("Almanackan är uppdaterad", MessageOf(Sub() f.Button1.PerformClick()))
+        Assert.Equal({"Anna 7A", "Bo 8B", "Cia 9A"}, Sql("Jupiter", "SELECT Elev || ' ' || Klass FROM Elever ORDER BY Elev"))
+    End Sub
+
+End Class
