@@ -40,7 +40,7 @@ Partial Public Class Form40
         End Try
         OleDbConnection2.Open()
 
-        If OleDbCommand1.ExecuteNonQuery = OleDbCommand2.ExecuteNonQuery Then
+        If Rader(OleDbCommand1) = Rader(OleDbCommand2) Then
             OleDbConnection2.Close()
             OleDbConnection3.Open()
             OleDbCommand3.ExecuteNonQuery()
@@ -63,6 +63,13 @@ Partial Public Class Form40
         End If
 
     End Sub
+
+    ' The number of rows that a SELECT returns.
+    Private Function Rader(ByVal command As System.Data.OleDb.OleDbCommand) As Integer
+        Dim tabell As New DataTable
+        tabell.Load(command.ExecuteReader())
+        Return tabell.Rows.Count
+    End Function
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
 

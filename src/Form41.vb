@@ -24,10 +24,10 @@ Public Class Form41
   ''' </summary>
   Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
     Dim Kopia2004 As String
-    ' Windows paths ignore case, so this lower-case path names the same file as the connection
-    ' strings in the designer. If the database is moved, both places must change together.
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
-    Kopia2004 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2004.mdb"
+    ' The database that the connection strings in the designer name, Jupiter.mdb in the working
+    ' folder; the year files are written beside it.
+    Dim Kopiafran As String = "Jupiter.mdb"
+    Kopia2004 = "jupiter2004.mdb"
     ' The copy must come before the deletes, so the year file holds the full year's rows. FileCopy
     ' overwrites an existing year file, so clicking this button a second time replaces the saved
     ' year with the already emptied database. FileCopy raises an error if the file is open. In
@@ -105,8 +105,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
     Dim Kopia2003 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
-    Kopia2003 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2003.mdb"
+    Dim Kopiafran As String = "Jupiter.mdb"
+    Kopia2003 = "jupiter2003.mdb"
     FileCopy(kopiafran, kopia2003)
 
     'Töm databasen
@@ -175,8 +175,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
     Dim Kopia2005 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
-    Kopia2005 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2005.mdb"
+    Dim Kopiafran As String = "Jupiter.mdb"
+    Kopia2005 = "jupiter2005.mdb"
     FileCopy(kopiafran, kopia2005)
 
     'Töm databasen
@@ -243,8 +243,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
     Dim Kopia2006 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
-    Kopia2006 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2006.mdb"
+    Dim Kopiafran As String = "Jupiter.mdb"
+    Kopia2006 = "jupiter2006.mdb"
     FileCopy(kopiafran, kopia2006)
 
     'Töm databasen
@@ -311,8 +311,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
     Dim Kopia2007 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
-    Kopia2007 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2007.mdb"
+    Dim Kopiafran As String = "Jupiter.mdb"
+    Kopia2007 = "jupiter2007.mdb"
     FileCopy(kopiafran, kopia2007)
 
     'Töm databasen
@@ -379,8 +379,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
     Dim Kopia2008 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
-    Kopia2008 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2008.mdb"
+    Dim Kopiafran As String = "Jupiter.mdb"
+    Kopia2008 = "jupiter2008.mdb"
     FileCopy(kopiafran, kopia2008)
 
     'Töm databasen
@@ -447,8 +447,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
     Dim Kopia2009 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
-    Kopia2009 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2009.mdb"
+    Dim Kopiafran As String = "Jupiter.mdb"
+    Kopia2009 = "jupiter2009.mdb"
     FileCopy(kopiafran, kopia2009)
 
     'Töm databasen
@@ -515,8 +515,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
     Dim Kopia2010 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
-    Kopia2010 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2010.mdb"
+    Dim Kopiafran As String = "Jupiter.mdb"
+    Kopia2010 = "jupiter2010.mdb"
     FileCopy(kopiafran, kopia2010)
 
     'Töm databasen
@@ -583,8 +583,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
     Dim Kopia2011 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
-    Kopia2011 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2011.mdb"
+    Dim Kopiafran As String = "Jupiter.mdb"
+    Kopia2011 = "jupiter2011.mdb"
     FileCopy(kopiafran, kopia2011)
 
     'Töm databasen
@@ -651,8 +651,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
     Dim Kopia2012 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
-    Kopia2012 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2012.mdb"
+    Dim Kopiafran As String = "Jupiter.mdb"
+    Kopia2012 = "jupiter2012.mdb"
     FileCopy(kopiafran, kopia2012)
 
     'Töm databasen
@@ -720,8 +720,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
     Dim Kopia2013 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
-    Kopia2013 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2013.mdb"
+    Dim Kopiafran As String = "Jupiter.mdb"
+    Kopia2013 = "jupiter2013.mdb"
     FileCopy(kopiafran, kopia2013)
 
     'Töm databasen
@@ -791,9 +791,9 @@ Public Class Form41
   ''' </summary>
   Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
     Dim Kopia2004 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2004.mdb"
+    Dim Kopiafran As String = "jupiter2004.mdb"
     ' Despite its name, this variable is the destination: the current database.
-    kopia2004 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
+    kopia2004 = "Jupiter.mdb"
     ' If the year file does not exist, FileCopy throws and the current database is left unchanged.
     ' The destination must not be held open, or the copy fails.
     FileCopy(kopiafran, kopia2004)
@@ -805,8 +805,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
     Dim Kopia2003 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2003.mdb"
-    kopia2003 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
+    Dim Kopiafran As String = "jupiter2003.mdb"
+    kopia2003 = "Jupiter.mdb"
     FileCopy(kopiafran, kopia2003)
 
     MessageBox.Show("Databasen är återställd")
@@ -817,8 +817,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
     Dim Kopia2005 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2005.mdb"
-    kopia2005 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
+    Dim Kopiafran As String = "jupiter2005.mdb"
+    kopia2005 = "Jupiter.mdb"
     FileCopy(kopiafran, kopia2005)
 
     MessageBox.Show("Databasen är återställd")
@@ -829,8 +829,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
     Dim Kopia2006 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2006.mdb"
-    kopia2006 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
+    Dim Kopiafran As String = "jupiter2006.mdb"
+    kopia2006 = "Jupiter.mdb"
     FileCopy(kopiafran, kopia2006)
 
     MessageBox.Show("Databasen är återställd")
@@ -841,8 +841,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
     Dim Kopia2007 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2007.mdb"
-    kopia2007 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
+    Dim Kopiafran As String = "jupiter2007.mdb"
+    kopia2007 = "Jupiter.mdb"
     FileCopy(kopiafran, kopia2007)
 
     MessageBox.Show("Databasen är återställd")
@@ -853,8 +853,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
     Dim Kopia2008 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2008.mdb"
-    kopia2008 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
+    Dim Kopiafran As String = "jupiter2008.mdb"
+    kopia2008 = "Jupiter.mdb"
     FileCopy(kopiafran, kopia2008)
 
     MessageBox.Show("Databasen är återställd")
@@ -864,8 +864,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
     Dim Kopia2009 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2009.mdb"
-    kopia2009 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
+    Dim Kopiafran As String = "jupiter2009.mdb"
+    kopia2009 = "Jupiter.mdb"
     FileCopy(kopiafran, kopia2009)
 
     MessageBox.Show("Databasen är återställd")
@@ -876,8 +876,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
     Dim Kopia2010 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2010.mdb"
-    kopia2010 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
+    Dim Kopiafran As String = "jupiter2010.mdb"
+    kopia2010 = "Jupiter.mdb"
     FileCopy(kopiafran, kopia2010)
 
     MessageBox.Show("Databasen är återställd")
@@ -888,8 +888,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
     Dim Kopia2011 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2011.mdb"
-    kopia2011 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
+    Dim Kopiafran As String = "jupiter2011.mdb"
+    kopia2011 = "Jupiter.mdb"
     FileCopy(kopiafran, kopia2011)
 
     MessageBox.Show("Databasen är återställd")
@@ -900,8 +900,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
     Dim Kopia2012 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2012.mdb"
-    kopia2012 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
+    Dim Kopiafran As String = "jupiter2012.mdb"
+    kopia2012 = "Jupiter.mdb"
     FileCopy(kopiafran, kopia2012)
 
     MessageBox.Show("Databasen är återställd")
@@ -912,8 +912,8 @@ Public Class Form41
   ''' </summary>
   Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
     Dim Kopia2013 As String
-    Dim Kopiafran As String = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter2013.mdb"
-    kopia2013 = "c:\program\sb lorbenor\jupiter 1.0.0.3\jupiter.mdb"
+    Dim Kopiafran As String = "jupiter2013.mdb"
+    kopia2013 = "Jupiter.mdb"
     FileCopy(kopiafran, kopia2013)
 
     MessageBox.Show("Databasen är återställd")

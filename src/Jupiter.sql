@@ -20,3 +20,7 @@ CREATE TABLE Frånvaro (Klass VARCHAR(50), Elev VARCHAR(50), Lektion VARCHAR(50)
 CREATE TABLE Frånvarotemp (Klass VARCHAR(50), Elev VARCHAR(50), Lektion VARCHAR(50), Datum DATETIME, Frånvarotid INTEGER, Löpnummer INTEGER PRIMARY KEY);
 CREATE TABLE Elever (Löpnummer INTEGER PRIMARY KEY, Elev VARCHAR(50), Klass VARCHAR(50));
 CREATE TABLE Användare (Användare VARCHAR(50), Lösen VARCHAR(50), Nivå VARCHAR(50), Löpnummer INTEGER PRIMARY KEY);
+-- A number moved into Frånvaro's Date/Time column (Frånvarotemp keeps Frånvarotid as a number)
+-- becomes, as in Jet, the date that many days after 1899-12-30.
+CREATE TRIGGER "Frånvarotid som datum" AFTER INSERT ON Frånvaro WHEN typeof(NEW.Frånvarotid) IN ('integer', 'real')
+BEGIN UPDATE Frånvaro SET Frånvarotid = date('1899-12-30', NEW.Frånvarotid || ' days') WHERE Löpnummer = NEW.Löpnummer; END;

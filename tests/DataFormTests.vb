@@ -79,4 +79,48 @@ Public Class DataFormTests
         Assert.Equal({"Anna 7A", "Bo 8B", "Cia 9A"}, Sql("Jupiter", "SELECT Elev || ' ' || Klass FROM Elever ORDER BY Elev"))
     End Sub
 
+    <Fact>
+    Public Sub AbsenceOfAKnownStudentIsMovedIntoFrånvaro()
+        Sql("Jupiter", "INSERT INTO Elever (Elev, Klass) VALUES ('Anna', '7A')")
+        Dim f As Form40 = Open(Of Form40)()
+        f.DataSet491.Frånvarotemp.Rows.Add("7A", "Anna", "Svenska", New Date(2004, 5, 3), 40, Nothing)
+        Assert.Equal("Frånvaron uppdaterad", MessageOf(Sub() f.Button2.PerformClick()))
+        Assert.Empty(Sql("Jupiter", "SELECT Elev FROM Frånvarotemp"))
+        f.TextBox1.Text = "Anna"
+        f.TextBox2.Text = "Svenska"
+        f.TextBox3.Text = "2004-05-03"
+        f.Button1.PerformClick()
+        Assert.Equal({New Date(1900, 2, 8)}, Column(f.DataSet401.Frånvaro, "Frånvarotid"))
+    End Sub
+
+    <Fact>
+    Public Sub AbsenceOfAnUnknownNameIsRefused()
+        Sql("Jupiter", "INSERT INTO Elever (Elev, Klass) VALUES ('Anna', '7A')")
+        Dim f As Form40 = Open(Of Form40)()
+        f.DataSet491.Frånvarotemp.Rows.Add("7A", "Anna", "Svenska", New Date(2004, 5, 3), 40, Nothing)
+        f.DataSet491.Frånvarotemp.Rows.Add("7A", "Okänd", "Svenska", New Date(2004, 5, 3), 40, Nothing)
+        Assert.Equal("Ogiltigt namn", MessageOf(Sub() f.Button2.PerformClick()))
+        Assert.Empty(Sql("Jupiter", "SELECT Elev FROM Frånvaro"))
+        Assert.Empty(Sql("Jupiter", "SELECT Elev FROM Frånvarotemp"))
+    End Sub
+
+    <Fact>
+    Public Sub SchoolYearIsCopiedEmptiedAndRestored()
+        Dim tables() As String = {"Administration", "Data", "Ekonomi", "Engelska", "Gymnastik", "Musik", "Naturorientering", "Rektor 1", "Rektor 2", "Rektor 3", "Samhällsorientering", "Slöjd", "Språkval - franska", "Språkval - spanska", "Språkval - tyska", "Svenska", "Prov ÅK 7", "Frånvaro"}
+        For Each table As String In tables
+            Sql("Jupiter", "INSERT INTO [" & table & "] (Löpnummer) VALUES (1)")
+        Next
+        Dim f As Form41 = Open(Of Form41)()
+        Assert.Equal("Databasen är kopierad", MessageOf(Sub() f.Button1.PerformClick()))
+        For Each table As String In tables
+            Assert.Empty(Sql("Jupiter", "SELECT * FROM [" & table & "]"))
+            Assert.Single(Sql("jupiter2004", "SELECT * FROM [" & table & "]"))
+        Next
+
+        Assert.Equal("Databasen är återställd", MessageOf(Sub() f.Button11.PerformClick()))
+        For Each table As String In tables
+            Assert.Single(Sql("Jupiter", "SELECT * FROM [" & table & "]"))
+        Next
+    End Sub
+
 End Class
