@@ -503,3 +503,73 @@ End Class
 Public Class DataSet51
     Inherits System.Data.DataSet
 End Class
+
+Public Class DataSet52
+    Inherits System.Data.DataSet
+
+    Public Sub New()
+        Kalender(Me, "Engelska")
+    End Sub
+
+    Public ReadOnly Property Engelska() As System.Data.DataTable
+        Get
+            Return Me.Tables("Engelska")
+        End Get
+    End Property
+End Class
+
+Public Class DataSet53
+    Inherits System.Data.DataSet
+
+    Public Sub New()
+        Kalender(Me, "Engelska")
+    End Sub
+
+    Public ReadOnly Property Engelska() As System.Data.DataTable
+        Get
+            Return Me.Tables("Engelska")
+        End Get
+    End Property
+End Class
+
+Public Class DataSet54
+    Inherits System.Data.DataSet
+
+    Public Sub New()
+        Kalender(Me, "Administration")
+    End Sub
+
+    Public ReadOnly Property Administration() As System.Data.DataTable
+        Get
+            Return Me.Tables("Administration")
+        End Get
+    End Property
+End Class
+
+Public Class DataSet55
+    Inherits System.Data.DataSet
+
+    Public Sub New()
+        Kalender(Me, "Administration")
+    End Sub
+
+    Public ReadOnly Property Administration() As System.Data.DataTable
+        Get
+            Return Me.Tables("Administration")
+        End Get
+    End Property
+End Class
+
+Public Class DataSet56
+    Inherits System.Data.DataSet
+
+    Public Sub New()
+        Kalender(Me, "Data")
+    End Sub
+
+    Public ReadOnly Property Data() As System.Data.DataTable
+        Get
+            Return Me.Tables("Data")
+        End Get
+    End Property
+End Class

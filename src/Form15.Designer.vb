@@ -18,6 +18,11 @@ Partial Class Form15
     Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbConnection1 As System.Data.OleDb.OleDbConnection
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents DataGrid1 As System.Windows.Forms.DataGrid
+    Friend WithEvents DataSet561 As WindowsApplication13.DataSet56
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
@@ -32,6 +37,52 @@ Partial Class Form15
         Me.OleDbUpdateCommand1 = New System.Data.OleDb.OleDbCommand
         Me.OleDbDeleteCommand1 = New System.Data.OleDb.OleDbCommand
         Me.OleDbConnection1 = New System.Data.OleDb.OleDbConnection
+        Me.TextBox1 = New System.Windows.Forms.TextBox
+        Me.Button1 = New System.Windows.Forms.Button
+        Me.Button2 = New System.Windows.Forms.Button
+        Me.DataGrid1 = New System.Windows.Forms.DataGrid
+        Me.DataSet561 = New WindowsApplication13.DataSet56
+        CType(Me.DataSet561, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGrid1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(8, 192)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.TabIndex = 0
+        Me.TextBox1.Text = "åååå-mm-dd"
+        Me.TextBox1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(256, 192)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(96, 23)
+        Me.Button1.TabIndex = 1
+        Me.Button1.Text = "Sök händelse"
+        '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(152, 192)
+        Me.Button2.Name = "Button2"
+        Me.Button2.TabIndex = 2
+        Me.Button2.Text = "Spara"
+        '
+        'DataSet561
+        '
+        Me.DataSet561.DataSetName = "DataSet56"
+        Me.DataSet561.Locale = New System.Globalization.CultureInfo("sv-SE")
+        '
+        'DataGrid1
+        '
+        Me.DataGrid1.DataMember = ""
+        Me.DataGrid1.DataSource = Me.DataSet561.Data
+        Me.DataGrid1.HeaderForeColor = System.Drawing.SystemColors.ControlText
+        Me.DataGrid1.Location = New System.Drawing.Point(8, 24)
+        Me.DataGrid1.Name = "DataGrid1"
+        Me.DataGrid1.Size = New System.Drawing.Size(344, 152)
+        Me.DataGrid1.TabIndex = 3
         '
         'OleDbDataAdapter1
         '
@@ -101,9 +152,13 @@ Partial Class Form15
         'Form15
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
-        Me.ClientSize = New System.Drawing.Size(688, 486)
+        Me.ClientSize = New System.Drawing.Size(368, 232)
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.DataGrid1, Me.TextBox1, Me.Button2, Me.Button1})
         Me.Name = "Form15"
-        Me.Text = "Form15"
+        Me.Text = "Data"
+        CType(Me.DataSet561, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGrid1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
 
     End Sub
 

@@ -11,4 +11,19 @@ Public Class Form15
 
     End Sub
 
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' The text fills the single ? in the LIKE filter; clearing first drops the previous search.
+        OleDbDataAdapter1.SelectCommand.Parameters("datum").Value = TextBox1.Text
+        DataSet561.Clear()
+        OleDbDataAdapter1.Fill(DataSet561)
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Try
+            OleDbDataAdapter1.Update(DataSet561.Data)
+        Catch ex As Exception
+        End Try
+        MessageBox.Show("Almanackan är uppdaterad")
+    End Sub
+
 End Class

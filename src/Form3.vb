@@ -80,11 +80,9 @@ Public Class Form3
     End Sub
 
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
-        ' This opens the same Form14 as the SO button, so any change to Form14 affects both menu
-        ' entries.
-        Dim f14 As New Form14()
-        f14.Show()
-        f14 = Nothing
+        Dim f15 As New Form15()
+        f15.Show()
+        f15 = Nothing
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click

@@ -1,6 +1,6 @@
 Imports System.Data
 
-' Jobs 4-18: each subject's calendar editor searches by date, loads all, and saves both grids.
+' Jobs 3-19: the subject buttons, each subject's calendar editor, and the search of all activities.
 Public Class CalendarEditorTests
     Inherits FormTest
 
@@ -13,6 +13,7 @@ Public Class CalendarEditorTests
     End Function
 
     <Theory>
+    <InlineData(GetType(Form4), "Engelska")>
     <InlineData(GetType(Form5), "Slöjd")>
     <InlineData(GetType(Form6), "Rektor 1")>
     <InlineData(GetType(Form7), "Rektor 2")>
@@ -24,6 +25,7 @@ Public Class CalendarEditorTests
     <InlineData(GetType(Form13), "Naturorientering")>
     <InlineData(GetType(Form14), "Samhällsorientering")>
     <InlineData(GetType(Form16), "Ekonomi")>
+    <InlineData(GetType(Form17), "Administration")>
     <InlineData(GetType(Form33), "Musik")>
     <InlineData(GetType(Form49), "Gymnastik")>
     Public Sub SearchesLoadsAndSavesItsCalendar(ByVal formType As Type, ByVal table As String)
@@ -48,6 +50,45 @@ Public Class CalendarEditorTests
         Assert.Equal("Almanackan är uppdaterad", MessageOf(Sub() Buttons(f, "Spara")(1).PerformClick()))
         Assert.Equal({"2004-05-01 Prov i svenska Anna", "2004-06-01 Fest Dan", "2004-09-01 Skolstart Eva"},
                      Sql("Jupiter", "SELECT Datum || ' ' || Händelse || ' ' || Ansvarig FROM [" & table & "] ORDER BY Datum"))
+    End Sub
+
+    <Fact>
+    Public Sub DataEditorSearchesAndSaves()
+        Sql("Jupiter", "INSERT INTO Data (Datum, Händelse, Ansvarig) VALUES ('2004-05-01', 'Nätverk', 'Anna'), ('2004-05-02', 'Skrivare', 'Bo')")
+        Dim f As Form15 = Open(Of Form15)()
+        f.TextBox1.Text = "2004-05-01"
+        f.Button1.PerformClick()
+        Assert.Equal({"Nätverk"}, f.DataSet561.Data.Rows.Cast(Of DataRow)().Select(Function(r) r("Händelse")))
+        f.DataSet561.Data.Rows(0)("Ansvarig") = "Cia"
+        f.DataSet561.Data.Rows.Add(New Date(2004, 5, 1), "Backup", "Dan")
+        Assert.Equal("Almanackan är uppdaterad", MessageOf(Sub() f.Button2.PerformClick()))
+        Assert.Equal({"Backup Dan", "Nätverk Cia", "Skrivare Bo"}, Sql("Jupiter", "SELECT Händelse || ' ' || Ansvarig FROM Data ORDER BY Händelse"))
+    End Sub
+
+    <Fact>
+    Public Sub EachSubjectButtonOpensItsEditor()
+        Dim editors As New Dictionary(Of String, Type) From {
+            {"Engelska", GetType(Form4)}, {"Slöjd", GetType(Form5)}, {"Rektor 1", GetType(Form6)}, {"Rektor 2", GetType(Form7)},
+            {"Rektor 3", GetType(Form8)}, {"Svenska", GetType(Form9)}, {"Franska", GetType(Form10)}, {"Tyska", GetType(Form11)},
+            {"Spanska", GetType(Form12)}, {"NO", GetType(Form13)}, {"SO", GetType(Form14)}, {"Data", GetType(Form15)},
+            {"Ekonomi", GetType(Form16)}, {"Administration", GetType(Form17)}, {"Musik", GetType(Form33)}, {"Gymnastik", GetType(Form49)}}
+        Dim f As Form3 = Open(Of Form3)()
+        Assert.Equal(editors.Keys.OrderBy(Function(k) k), f.Controls.OfType(Of Button)().Select(Function(b) b.Text).OrderBy(Function(k) k))
+        For Each editor As KeyValuePair(Of String, Type) In editors
+            f.Controls.OfType(Of Button)().Single(Function(b) b.Text = editor.Key).PerformClick()
+            Assert.Single(Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType() Is editor.Value))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub SearchOfAllActivitiesFindsOneDateInEveryCalendar()
+        Sql("Jupiter", "INSERT INTO Svenska (Datum, Händelse) VALUES ('2004-05-01', 'Prov'), ('2004-05-02', 'Möte')")
+        Sql("Jupiter", "INSERT INTO [Rektor 1] (Datum, Händelse) VALUES ('2004-05-01', 'Konferens')")
+        Sql("Jupiter", "INSERT INTO Data (Datum, Händelse) VALUES ('2004-05-03', 'Backup')")
+        Dim f As Form48 = Open(Of Form48)()
+        f.TextBox1.Text = "2004-05-01"
+        f.Button1.PerformClick()
+        Assert.Equal({"Rektor 1 Konferens", "Svenska Prov"}, f.DataTable1.Rows.Cast(Of DataRow)().Select(Function(r) r("Kalender") & " " & r("Händelse")))
     End Sub
 
     <Fact>
