@@ -7,6 +7,11 @@ Friend Module DataSetTables
         Tabell(ds, name, "Datum", GetType(Date), "Händelse", GetType(String), "Ansvarig", GetType(String), "Löpnummer", GetType(Integer))
     End Sub
 
+    ' The events of every calendar, each with its calendar's name.
+    Friend Sub HändelseTabell(ByVal ds As System.Data.DataSet, ByVal name As String)
+        Tabell(ds, name, "Kalender", GetType(String), "Datum", GetType(Date), "Händelse", GetType(String), "Ansvarig", GetType(String))
+    End Sub
+
     Friend Sub ProvTabell(ByVal ds As System.Data.DataSet, ByVal name As String)
         Tabell(ds, name, "Klass", GetType(String), "Provdatum", GetType(Date), "Ansvarig lärare", GetType(String), "Ämne", GetType(String), "Sal", GetType(String), "Löpnummer", GetType(Integer))
     End Sub
@@ -570,6 +575,20 @@ Public Class DataSet56
     Public ReadOnly Property Data() As System.Data.DataTable
         Get
             Return Me.Tables("Data")
+        End Get
+    End Property
+End Class
+
+Public Class DataSet57
+    Inherits System.Data.DataSet
+
+    Public Sub New()
+        HändelseTabell(Me, "Händelser")
+    End Sub
+
+    Public ReadOnly Property Händelser() As System.Data.DataTable
+        Get
+            Return Me.Tables("Händelser")
         End Get
     End Property
 End Class

@@ -163,7 +163,7 @@ Partial Class Form42
         'OleDbCommand2
         '
         Me.OleDbCommand2.CommandText = "SELECT TOP 1 lösen FROM användare WHERE (användare = @användare)"
-        Me.OleDbCommand2.Connection = Me.OleDbConnection1
+        Me.OleDbCommand2.Connection = Me.OleDbConnection2
         Me.OleDbCommand2.Parameters.Add(New System.Data.OleDb.OleDbParameter("användare", System.Data.OleDb.OleDbType.VarChar, 50, "användare"))
         '
         'OleDbUpdateCommand1
@@ -182,7 +182,7 @@ Partial Class Form42
         '
         Me.OleDbCommand1.CommandText = "SELECT användare, lösen FROM användare WHERE (användare = @användare AND lösen = " & _
         "@lösen)"
-        Me.OleDbCommand1.Connection = Me.OleDbConnection1
+        Me.OleDbCommand1.Connection = Me.OleDbConnection2
         Me.OleDbCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("användare", System.Data.OleDb.OleDbType.VarChar, 50))
         Me.OleDbCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("lösen", System.Data.OleDb.OleDbType.VarChar, 50))
         '

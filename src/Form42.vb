@@ -15,9 +15,12 @@ Public Class Form42
         Application.Run(New Form42())
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         OleDbConnection2.Open()
+        OleDbCommand1.Parameters("användare").Value = TextBox1.Text
+        OleDbCommand1.Parameters("lösen").Value = TextBox2.Text
+        OleDbCommand2.Parameters("användare").Value = TextBox1.Text
 
         If OleDbCommand1.ExecuteScalar = OleDbCommand2.ExecuteScalar Then
 
@@ -77,7 +80,7 @@ Public Class Form42
     End Sub
 
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         End
 

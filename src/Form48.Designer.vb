@@ -18,7 +18,7 @@ Partial Class Form48
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents DataTable1 As System.Data.DataTable
+    Friend WithEvents DataSet571 As WindowsApplication13.DataSet57
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents DataGrid1 As System.Windows.Forms.DataGrid
     Friend WithEvents OleDbDataAdapter1 As System.Data.OleDb.OleDbDataAdapter
@@ -30,10 +30,10 @@ Partial Class Form48
         Me.OleDbDataAdapter1 = New System.Data.OleDb.OleDbDataAdapter
         Me.OleDbSelectCommand1 = New System.Data.OleDb.OleDbCommand
         Me.OleDbConnection1 = New System.Data.OleDb.OleDbConnection
-        Me.DataTable1 = New System.Data.DataTable
+        Me.DataSet571 = New WindowsApplication13.DataSet57
         Me.TextBox1 = New System.Windows.Forms.TextBox
         CType(Me.DataGrid1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DataTable1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataSet571, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'Button1
@@ -46,17 +46,17 @@ Partial Class Form48
         'DataGrid1
         '
         Me.DataGrid1.DataMember = ""
-        Me.DataGrid1.DataSource = Me.DataTable1
+        Me.DataGrid1.DataSource = Me.DataSet571.Händelser
         Me.DataGrid1.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.DataGrid1.Location = New System.Drawing.Point(8, 40)
         Me.DataGrid1.Name = "DataGrid1"
-        Me.DataGrid1.ReadOnly = True
         Me.DataGrid1.Size = New System.Drawing.Size(472, 280)
         Me.DataGrid1.TabIndex = 2
         '
         'OleDbDataAdapter1
         '
         Me.OleDbDataAdapter1.SelectCommand = Me.OleDbSelectCommand1
+        Me.OleDbDataAdapter1.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Händelser")})
         '
         'OleDbSelectCommand1
         '
@@ -87,10 +87,10 @@ Partial Class Form48
         Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Program\BelmeVo\Jupiter 1.0" & _
             ".0.3\Jupiter.mdb;Persist Security Info=False;"
         '
-        'DataTable1
+        'DataSet571
         '
-        Me.DataTable1.Locale = New System.Globalization.CultureInfo("sv-SE")
-        Me.DataTable1.TableName = "Händelser"
+        Me.DataSet571.DataSetName = "DataSet57"
+        Me.DataSet571.Locale = New System.Globalization.CultureInfo("sv-SE")
         '
         'TextBox1
         '
@@ -109,7 +109,7 @@ Partial Class Form48
         Me.Name = "Form48"
         Me.Text = "Sök i alla skolans aktiviteter"
         CType(Me.DataGrid1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DataTable1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataSet571, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub

@@ -15,8 +15,8 @@ Public Class Form48
         ' The date fills the LIKE filter, as in the editors' search; clearing first drops the
         ' previous date's events.
         OleDbDataAdapter1.SelectCommand.Parameters("datum").Value = TextBox1.Text
-        DataTable1.Clear()
-        OleDbDataAdapter1.Fill(DataTable1)
+        DataSet571.Clear()
+        OleDbDataAdapter1.Fill(DataSet571)
     End Sub
 
 End Class

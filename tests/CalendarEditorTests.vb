@@ -13,25 +13,24 @@ Public Class CalendarEditorTests
     End Function
 
     <Theory>
-    <InlineData(GetType(Form4), "Engelska")>
-    <InlineData(GetType(Form5), "Slöjd")>
-    <InlineData(GetType(Form6), "Rektor 1")>
-    <InlineData(GetType(Form7), "Rektor 2")>
-    <InlineData(GetType(Form8), "Rektor 3")>
-    <InlineData(GetType(Form9), "Svenska")>
-    <InlineData(GetType(Form10), "Språkval - franska")>
-    <InlineData(GetType(Form11), "Språkval - tyska")>
-    <InlineData(GetType(Form12), "Språkval - spanska")>
-    <InlineData(GetType(Form13), "Naturorientering")>
-    <InlineData(GetType(Form14), "Samhällsorientering")>
-    <InlineData(GetType(Form16), "Ekonomi")>
-    <InlineData(GetType(Form17), "Administration")>
-    <InlineData(GetType(Form33), "Musik")>
-    <InlineData(GetType(Form49), "Gymnastik")>
-    Public Sub SearchesLoadsAndSavesItsCalendar(ByVal formType As Type, ByVal table As String)
+    <InlineData("Engelska", "Engelska")>
+    <InlineData("Slöjd", "Slöjd")>
+    <InlineData("Rektor 1", "Rektor 1")>
+    <InlineData("Rektor 2", "Rektor 2")>
+    <InlineData("Rektor 3", "Rektor 3")>
+    <InlineData("Svenska", "Svenska")>
+    <InlineData("Franska", "Språkval - franska")>
+    <InlineData("Tyska", "Språkval - tyska")>
+    <InlineData("Spanska", "Språkval - spanska")>
+    <InlineData("NO", "Naturorientering")>
+    <InlineData("SO", "Samhällsorientering")>
+    <InlineData("Ekonomi", "Ekonomi")>
+    <InlineData("Administration", "Administration")>
+    <InlineData("Musik", "Musik")>
+    <InlineData("Gymnastik", "Gymnastik")>
+    Public Sub SearchesLoadsAndSavesItsCalendar(ByVal caption As String, ByVal table As String)
         Sql("Jupiter", "INSERT INTO [" & table & "] (Datum, Händelse, Ansvarig) VALUES ('2004-05-01', 'Prov', 'Anna'), ('2004-05-02', 'Möte', 'Bo'), ('2004-06-01', 'Fest', 'Cia')")
-        Dim f As Form = CType(Activator.CreateInstance(formType), Form)
-        f.Show()
+        Dim f As Form = FromSubjects(caption)
         Dim upper As DataTable = Grids(f)(0), lower As DataTable = Grids(f)(1)
 
         f.Controls.OfType(Of TextBox)().Single().Text = "2004-05-01"
@@ -55,7 +54,7 @@ Public Class CalendarEditorTests
     <Fact>
     Public Sub DataEditorSearchesAndSaves()
         Sql("Jupiter", "INSERT INTO Data (Datum, Händelse, Ansvarig) VALUES ('2004-05-01', 'Nätverk', 'Anna'), ('2004-05-02', 'Skrivare', 'Bo')")
-        Dim f As Form15 = Open(Of Form15)()
+        Dim f As Form15 = CType(FromSubjects("Data"), Form15)
         f.TextBox1.Text = "2004-05-01"
         f.Button1.PerformClick()
         Assert.Equal({"Nätverk"}, f.DataSet561.Data.Rows.Cast(Of DataRow)().Select(Function(r) r("Händelse")))
@@ -66,35 +65,20 @@ Public Class CalendarEditorTests
     End Sub
 
     <Fact>
-    Public Sub EachSubjectButtonOpensItsEditor()
-        Dim editors As New Dictionary(Of String, Type) From {
-            {"Engelska", GetType(Form4)}, {"Slöjd", GetType(Form5)}, {"Rektor 1", GetType(Form6)}, {"Rektor 2", GetType(Form7)},
-            {"Rektor 3", GetType(Form8)}, {"Svenska", GetType(Form9)}, {"Franska", GetType(Form10)}, {"Tyska", GetType(Form11)},
-            {"Spanska", GetType(Form12)}, {"NO", GetType(Form13)}, {"SO", GetType(Form14)}, {"Data", GetType(Form15)},
-            {"Ekonomi", GetType(Form16)}, {"Administration", GetType(Form17)}, {"Musik", GetType(Form33)}, {"Gymnastik", GetType(Form49)}}
-        Dim f As Form3 = Open(Of Form3)()
-        Assert.Equal(editors.Keys.OrderBy(Function(k) k), f.Controls.OfType(Of Button)().Select(Function(b) b.Text).OrderBy(Function(k) k))
-        For Each editor As KeyValuePair(Of String, Type) In editors
-            f.Controls.OfType(Of Button)().Single(Function(b) b.Text = editor.Key).PerformClick()
-            Assert.Single(Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType() Is editor.Value))
-        Next
-    End Sub
-
-    <Fact>
     Public Sub SearchOfAllActivitiesFindsOneDateInEveryCalendar()
         Sql("Jupiter", "INSERT INTO Svenska (Datum, Händelse) VALUES ('2004-05-01', 'Prov'), ('2004-05-02', 'Möte')")
         Sql("Jupiter", "INSERT INTO [Rektor 1] (Datum, Händelse) VALUES ('2004-05-01', 'Konferens')")
         Sql("Jupiter", "INSERT INTO Data (Datum, Händelse) VALUES ('2004-05-03', 'Backup')")
-        Dim f As Form48 = Open(Of Form48)()
+        Dim f As Form48 = CType(FromMenu("Lägg in händelser", "Sök i alla skolans aktiviteter"), Form48)
         f.TextBox1.Text = "2004-05-01"
         f.Button1.PerformClick()
-        Assert.Equal({"Rektor 1 Konferens", "Svenska Prov"}, f.DataTable1.Rows.Cast(Of DataRow)().Select(Function(r) r("Kalender") & " " & r("Händelse")))
+        Assert.Equal({"Rektor 1 Konferens", "Svenska Prov"}, f.DataSet571.Händelser.Rows.Cast(Of DataRow)().Select(Function(r) r("Kalender") & " " & r("Händelse")))
     End Sub
 
     <Fact>
     Public Sub RowChangedSinceLoadingIsNotOverwritten()
         Sql("Jupiter", "INSERT INTO Svenska (Datum, Händelse, Ansvarig) VALUES ('2004-05-01', 'Prov', 'Anna')")
-        Dim f As Form9 = Open(Of Form9)()
+        Dim f As Form9 = CType(FromSubjects("Svenska"), Form9)
         f.TextBox1.Text = "2004-05-01"
         f.Button1.PerformClick()
         Sql("Jupiter", "UPDATE Svenska SET Ansvarig = 'Bo'")

@@ -11,7 +11,7 @@ Public Class DataFormTests
     <Fact>
     Public Sub TestsAreSearchedByClassLoadedAndSaved()
         Sql("Jupiter", "INSERT INTO [Prov ÅK 7] (Klass, Provdatum, [Ansvarig lärare], Ämne, Sal) VALUES ('7A', '2004-05-03', 'Anna', 'Svenska', 'A1'), ('8B', '2004-05-04', 'Bo', 'Tyska', 'B2')")
-        Dim f As Form36 = Open(Of Form36)()
+        Dim f As Form36 = CType(FromMenu("Lägg in händelser", "Lägg in proven"), Form36)
         f.TextBox1.Text = "7A"
         f.Button1.PerformClick()
         Assert.Equal({"Svenska"}, Column(f.DataSet381.Prov_ÅK_7, "Ämne"))
@@ -29,7 +29,7 @@ Public Class DataFormTests
     <Fact>
     Public Sub AbsenceIsSearchedByStudentLessonAndDate()
         Sql("Jupiter", "INSERT INTO Frånvaro (Klass, Elev, Lektion, Datum) VALUES ('7A', 'Anna', 'Svenska', '2004-05-03'), ('7A', 'Anna', 'Tyska', '2004-05-03'), ('7A', 'Bo', 'Svenska', '2004-05-03'), ('7A', 'Anna', 'Svenska', '2004-05-04')")
-        Dim f As Form40 = Open(Of Form40)()
+        Dim f As Form40 = CType(FromMenu("Lägg in händelser", "Lägg in frånvaro"), Form40)
         f.TextBox1.Text = "Anna"
         f.TextBox2.Text = "Svenska"
         f.TextBox3.Text = "2004-05-03"
@@ -41,7 +41,7 @@ Public Class DataFormTests
     <Fact>
     Public Sub SuperuserLoginOpensAdministrationOrRefuses()
         Sql("Jupiter", "INSERT INTO Användare (Användare, Lösen, Nivå) VALUES ('admin', 'hemligt', '1')")
-        Dim f As Form43 = Open(Of Form43)()
+        Dim f As Form43 = CType(FromMenu("Systemadministration", "Login"), Form43)
         f.TextBox1.Text = "admin"
         f.TextBox2.Text = "fel"
         f.TextBox3.Text = "1"
@@ -55,20 +55,20 @@ Public Class DataFormTests
 
     <Fact>
     Public Sub UsersAreSearchedChangedAndSaved()
+        Dim f As Form44 = CType(FromButton(Administration(), "Användaradministration"), Form44)
         Sql("Jupiter", "INSERT INTO Användare (Användare, Lösen, Nivå) VALUES ('anna', 'a', '1'), ('bo', 'b', '2')")
-        Dim f As Form44 = Open(Of Form44)()
         f.TextBox1.Text = "an%"
         f.Button2.PerformClick()
         Assert.Equal({"anna"}, Column(f.DataSet451.Användare, "Användare"))
         f.DataSet451.Användare.Rows(0)("Lösen") = "nytt"
         Assert.Equal("Databasen är uppdaterad med användare", MessageOf(Sub() f.Button1.PerformClick()))
-        Assert.Equal({"anna nytt", "bo b"}, Sql("Jupiter", "SELECT Användare || ' ' || Lösen FROM Användare ORDER BY Användare"))
+        Assert.Equal({"admin hemligt", "anna nytt", "bo b"}, Sql("Jupiter", "SELECT Användare || ' ' || Lösen FROM Användare ORDER BY Användare"))
     End Sub
 
     <Fact>
     Public Sub StudentsAreSearchedLoadedAndAdded()
         Sql("Jupiter", "INSERT INTO Elever (Elev, Klass) VALUES ('Anna', '7A'), ('Bo', '8B')")
-        Dim f As Form57 = Open(Of Form57)()
+        Dim f As Form57 = CType(FromButton(Administration(), "Elever"), Form57)
         f.TextBox1.Text = "B%"
         f.Button3.PerformClick()
         Assert.Equal({"Bo"}, Column(f.DataSet501.Elever, "Elev"))
@@ -82,7 +82,7 @@ Public Class DataFormTests
     <Fact>
     Public Sub AbsenceOfAKnownStudentIsMovedIntoFrånvaro()
         Sql("Jupiter", "INSERT INTO Elever (Elev, Klass) VALUES ('Anna', '7A')")
-        Dim f As Form40 = Open(Of Form40)()
+        Dim f As Form40 = CType(FromMenu("Lägg in händelser", "Lägg in frånvaro"), Form40)
         f.DataSet491.Frånvarotemp.Rows.Add("7A", "Anna", "Svenska", New Date(2004, 5, 3), 40, Nothing)
         Assert.Equal("Frånvaron uppdaterad", MessageOf(Sub() f.Button2.PerformClick()))
         Assert.Empty(Sql("Jupiter", "SELECT Elev FROM Frånvarotemp"))
@@ -96,7 +96,7 @@ Public Class DataFormTests
     <Fact>
     Public Sub AbsenceOfAnUnknownNameIsRefused()
         Sql("Jupiter", "INSERT INTO Elever (Elev, Klass) VALUES ('Anna', '7A')")
-        Dim f As Form40 = Open(Of Form40)()
+        Dim f As Form40 = CType(FromMenu("Lägg in händelser", "Lägg in frånvaro"), Form40)
         f.DataSet491.Frånvarotemp.Rows.Add("7A", "Anna", "Svenska", New Date(2004, 5, 3), 40, Nothing)
         f.DataSet491.Frånvarotemp.Rows.Add("7A", "Okänd", "Svenska", New Date(2004, 5, 3), 40, Nothing)
         Assert.Equal("Ogiltigt namn", MessageOf(Sub() f.Button2.PerformClick()))
@@ -110,7 +110,7 @@ Public Class DataFormTests
         For Each table As String In tables
             Sql("Jupiter", "INSERT INTO [" & table & "] (Löpnummer) VALUES (1)")
         Next
-        Dim f As Form41 = Open(Of Form41)()
+        Dim f As Form41 = CType(FromButton(Administration(), "Byt läsår"), Form41)
         Assert.Equal("Databasen är kopierad", MessageOf(Sub() f.Button1.PerformClick()))
         For Each table As String In tables
             Assert.Empty(Sql("Jupiter", "SELECT * FROM [" & table & "]"))

@@ -58,6 +58,42 @@ Public MustInherit Class FormTest
         Return f
     End Function
 
+    ' Runs the action and returns the window that it opened.
+    Protected Shared Function Opened(ByVal action As Action) As Form
+        Dim before As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
+        action()
+        Return Application.OpenForms.Cast(Of Form)().Except(before).Single()
+    End Function
+
+    ' Opens the main window, as the login does, and returns the window that the menu item opens.
+    Protected Shared Function FromMenu(ByVal ParamArray path() As String) As Form
+        Dim item As Menu = Open(Of Form1)().Menu
+        For Each text As String In path
+            item = item.MenuItems.Cast(Of MenuItem)().Single(Function(m) m.Text = text)
+        Next
+        Return Opened(AddressOf CType(item, MenuItem).PerformClick)
+    End Function
+
+    ' The window that a button of a window opens.
+    Protected Shared Function FromButton(ByVal f As Form, ByVal caption As String) As Form
+        Return Opened(AddressOf f.Controls.OfType(Of Button)().Single(Function(b) b.Text = caption).PerformClick)
+    End Function
+
+    ' The editor that a subject button of Lägg in skolans aktiviteter opens.
+    Protected Shared Function FromSubjects(ByVal caption As String) As Form
+        Return FromButton(FromMenu("Lägg in händelser", "Lägg in skolans aktiviteter"), caption)
+    End Function
+
+    ' The superuser's window, opened by Systemadministration > Login with a user of level 1.
+    Protected Shared Function Administration() As Form45
+        Sql("Jupiter", "INSERT INTO Användare (Användare, Lösen, Nivå) VALUES ('admin', 'hemligt', '1')")
+        Dim login As Form43 = CType(FromMenu("Systemadministration", "Login"), Form43)
+        login.TextBox1.Text = "admin"
+        login.TextBox2.Text = "hemligt"
+        login.TextBox3.Text = "1"
+        Return CType(Opened(AddressOf login.Button1.PerformClick), Form45)
+    End Function
+
     ' Runs the action and returns the text of the message box that it shows, which is closed.
     Protected Shared Function MessageOf(ByVal action As Action) As String
         Dim text As String = Nothing
