@@ -296,7 +296,6 @@ Namespace Global.System.Data.OleDb
         Private _sourceVersion As DataRowVersion = DataRowVersion.Current
         Private _direction As ParameterDirection = ParameterDirection.Input
         Private _value As Object
-        Private _type As OleDbType = OleDbType.VarWChar
         Private _size As Integer
         Private _isNullable As Boolean
 
@@ -305,7 +304,6 @@ Namespace Global.System.Data.OleDb
 
         Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer)
             _name = name
-            _type = dataType
             _size = size
         End Sub
 
@@ -321,15 +319,6 @@ Namespace Global.System.Data.OleDb
             _sourceVersion = srcVersion
             _value = value
         End Sub
-
-        Public Property OleDbType() As OleDbType
-            Get
-                Return _type
-            End Get
-            Set(ByVal value As OleDbType)
-                _type = value
-            End Set
-        End Property
 
         Public Overrides Property DbType() As DbType
             Get
