@@ -92,7 +92,10 @@ Namespace Global.CrystalDecisions.Windows.Forms
 
         Protected Overrides Sub OnLoad(ByVal e As EventArgs)
             If TypeOf ReportSource Is CrystalDecisions.CrystalReports.Engine.ReportClass Then
-                _grid.DataSource = CType(ReportSource, CrystalDecisions.CrystalReports.Engine.ReportClass).Load()
+                Dim rows As DataTable = CType(ReportSource, CrystalDecisions.CrystalReports.Engine.ReportClass).Load()
+                ' Mono's read-only grid throws on focus when it has no rows, unless its view forbids new rows.
+                rows.DefaultView.AllowNew = False
+                _grid.DataSource = rows
             End If
             MyBase.OnLoad(e)
         End Sub

@@ -42,4 +42,13 @@ Public Class ReportTests
         Assert.Equal(expected, String.Join(",", rows.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(column))).OrderBy(Function(v) v, StringComparer.Ordinal)))
     End Sub
 
+    <Fact>
+    Public Sub ReportWindowWithNoRowsOpensEmpty()
+        Dim f As Form = FromMenu("Rapporter", "Administration")
+        Dim viewer As CrystalDecisions.Windows.Forms.CrystalReportViewer = f.Controls.OfType(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)().Single()
+        Assert.True(f.Visible)
+        viewer.Controls.OfType(Of DataGrid)().Single().Focus()
+        Assert.Equal(0, CType(viewer.Controls.OfType(Of DataGrid)().Single().DataSource, DataTable).Rows.Count)
+    End Sub
+
 End Class
