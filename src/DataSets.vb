@@ -37,6 +37,15 @@ Friend Module DataSetTables
         For i As Integer = 0 To columns.Length - 1 Step 2
             table.Columns.Add(CStr(columns(i)), CType(columns(i + 1), Type))
         Next
+        ' The AutoNumber Löpnummer is the key, so that a second Fill refreshes the rows it holds.
+        ' A new row gets a negative number; an INSERT that leaves Löpnummer out gets the database's own.
+        Dim key As System.Data.DataColumn = table.Columns("Löpnummer")
+        If Not key Is Nothing Then
+            key.AutoIncrement = True
+            key.AutoIncrementSeed = -1
+            key.AutoIncrementStep = -1
+            table.PrimaryKey = New System.Data.DataColumn() {key}
+        End If
     End Sub
 
 End Module

@@ -73,7 +73,7 @@ Public Class DataFormTests
         f.Button3.PerformClick()
         Assert.Equal({"Bo"}, Column(f.DataSet501.Elever, "Elev"))
         f.Hämta.PerformClick()
-        Assert.Equal({"Anna", "Bo"}, Column(f.DataSet501.Elever, "Elev").Distinct().OrderBy(Function(n) n))
+        Assert.Equal({"Anna", "Bo"}, Column(f.DataSet501.Elever, "Elev").OrderBy(Function(n) n))
         f.DataSet501.Elever.Rows.Add(Nothing, "Cia", "9A")
         Assert.Equal("Almanackan är uppdaterad", MessageOf(Sub() f.Button1.PerformClick()))
         Assert.Equal({"Anna 7A", "Bo 8B", "Cia 9A"}, Sql("Jupiter", "SELECT Elev || ' ' || Klass FROM Elever ORDER BY Elev"))
