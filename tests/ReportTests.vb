@@ -45,10 +45,10 @@ Public Class ReportTests
     <Fact>
     Public Sub ReportWindowWithNoRowsOpensEmpty()
         Dim f As Form = FromMenu("Rapporter", "Administration")
-        Dim viewer As CrystalDecisions.Windows.Forms.CrystalReportViewer = f.Controls.OfType(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)().Single()
+        Dim grid As DataGrid = f.Controls.OfType(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)().Single().Controls.OfType(Of DataGrid)().Single()
         Assert.True(f.Visible)
-        viewer.Controls.OfType(Of DataGrid)().Single().Focus()
-        Assert.Equal(0, CType(viewer.Controls.OfType(Of DataGrid)().Single().DataSource, DataTable).Rows.Count)
+        grid.Focus()
+        Assert.Equal(0, CType(grid.DataSource, DataTable).Rows.Count)
     End Sub
 
 End Class
