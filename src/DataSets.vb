@@ -38,12 +38,11 @@ Friend Module DataSetTables
             table.Columns.Add(CStr(columns(i)), CType(columns(i + 1), Type))
         Next
         ' The AutoNumber Löpnummer is the key, so that a second Fill refreshes the rows it holds.
-        ' A new row gets a negative number; an INSERT that leaves Löpnummer out gets the database's own.
+        ' A new row gets the number after the highest loaded, which is the number the database gives next.
         Dim key As System.Data.DataColumn = table.Columns("Löpnummer")
         If Not key Is Nothing Then
             key.AutoIncrement = True
-            key.AutoIncrementSeed = -1
-            key.AutoIncrementStep = -1
+            key.AutoIncrementSeed = 1
             table.PrimaryKey = New System.Data.DataColumn() {key}
         End If
     End Sub

@@ -24,3 +24,13 @@ CREATE TABLE Användare (Användare VARCHAR(50), Lösen VARCHAR(50), Nivå VARCH
 -- becomes, as in Jet, the date that many days after 1899-12-30.
 CREATE TRIGGER "Frånvarotid som datum" AFTER INSERT ON Frånvaro WHEN typeof(NEW.Frånvarotid) IN ('integer', 'real')
 BEGIN UPDATE Frånvaro SET Frånvarotid = date('1899-12-30', NEW.Frånvarotid || ' days') WHERE Löpnummer = NEW.Löpnummer; END;
+-- A window that did not load every row numbers its new row after the rows it holds; the stored row
+-- with that number moves to the next free one, so the new row is stored under its window's number.
+CREATE TRIGGER "Gymnastik: nytt löpnummer" BEFORE INSERT ON "Gymnastik"
+BEGIN UPDATE "Gymnastik" SET Löpnummer = (SELECT MAX(Löpnummer) + 1 FROM "Gymnastik") WHERE Löpnummer = NEW.Löpnummer; END;
+CREATE TRIGGER "Prov ÅK 7: nytt löpnummer" BEFORE INSERT ON "Prov ÅK 7"
+BEGIN UPDATE "Prov ÅK 7" SET Löpnummer = (SELECT MAX(Löpnummer) + 1 FROM "Prov ÅK 7") WHERE Löpnummer = NEW.Löpnummer; END;
+CREATE TRIGGER "Användare: nytt löpnummer" BEFORE INSERT ON "Användare"
+BEGIN UPDATE "Användare" SET Löpnummer = (SELECT MAX(Löpnummer) + 1 FROM "Användare") WHERE Löpnummer = NEW.Löpnummer; END;
+CREATE TRIGGER "Elever: nytt löpnummer" BEFORE INSERT ON "Elever"
+BEGIN UPDATE "Elever" SET Löpnummer = (SELECT MAX(Löpnummer) + 1 FROM "Elever") WHERE Löpnummer = NEW.Löpnummer; END;

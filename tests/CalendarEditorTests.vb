@@ -50,6 +50,8 @@ Public Class CalendarEditorTests
         Assert.Equal("Almanackan är uppdaterad", MessageOf(Sub() Buttons(f, "Spara")(1).PerformClick()))
         Assert.Equal({"2004-05-01 Prov i svenska Anna", "2004-06-01 Fest Dan", "2004-09-01 Skolstart Eva"},
                      Sql("Jupiter", "SELECT Datum || ' ' || Händelse || ' ' || Ansvarig FROM [" & table & "] ORDER BY Datum"))
+        Buttons(f, "Hämta")(0).PerformClick()
+        Assert.Equal(3, lower.Rows.Count)
     End Sub
 
     <Fact>

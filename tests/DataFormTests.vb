@@ -68,7 +68,8 @@ Public Class DataFormTests
     <Fact>
     Public Sub StudentsAreSearchedLoadedAndAdded()
         Sql("Jupiter", "INSERT INTO Elever (Elev, Klass) VALUES ('Anna', '7A'), ('Bo', '8B')")
-        Dim f As Form57 = CType(FromButton(Administration(), "Elever"), Form57)
+        Dim admin As Form45 = Administration()
+        Dim f As Form57 = CType(FromButton(admin, "Elever"), Form57)
         f.TextBox1.Text = "B%"
         f.Button3.PerformClick()
         Assert.Equal({"Bo"}, Column(f.DataSet501.Elever, "Elev"))
@@ -77,6 +78,11 @@ Public Class DataFormTests
         f.DataSet501.Elever.Rows.Add(Nothing, "Cia", "9A")
         Assert.Equal("Almanackan är uppdaterad", MessageOf(Sub() f.Button1.PerformClick()))
         Assert.Equal({"Anna 7A", "Bo 8B", "Cia 9A"}, Sql("Jupiter", "SELECT Elev || ' ' || Klass FROM Elever ORDER BY Elev"))
+        f.Close()
+        Dim second As Form57 = CType(FromButton(admin, "Elever"), Form57)
+        second.DataSet501.Elever.Rows.Add(Nothing, "Dan", "9B")
+        Assert.Equal("Almanackan är uppdaterad", MessageOf(Sub() second.Button1.PerformClick()))
+        Assert.Equal({"Anna 7A", "Bo 8B", "Cia 9A", "Dan 9B"}, Sql("Jupiter", "SELECT Elev || ' ' || Klass FROM Elever ORDER BY Elev"))
     End Sub
 
     <Fact>
