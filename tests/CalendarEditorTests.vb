@@ -42,7 +42,6 @@ Public Class CalendarEditorTests
         Assert.Equal({"Prov i svenska"}, Sql("Jupiter", "SELECT Händelse FROM [" & table & "] WHERE Datum = '2004-05-01'"))
 
         Buttons(f, "Hämta")(0).PerformClick()
-        Buttons(f, "Hämta")(0).PerformClick()
         Assert.Equal(3, lower.Rows.Count)
         lower.Rows.Cast(Of DataRow)().Single(Function(r) r("Händelse").Equals("Fest"))("Ansvarig") = "Dan"
         lower.Rows.Cast(Of DataRow)().Single(Function(r) r("Händelse").Equals("Möte")).Delete()
