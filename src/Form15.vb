@@ -21,9 +21,10 @@ Public Class Form15
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Try
             OleDbDataAdapter1.Update(DataSet561.Data)
+            MessageBox.Show("Almanackan är uppdaterad")
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
-        MessageBox.Show("Almanackan är uppdaterad")
     End Sub
 
 End Class

@@ -37,6 +37,8 @@ Partial Public Class Form40
         Try
             OleDbDataAdapter2.Update(DataSet491)
         Catch se As Exception
+            MessageBox.Show(se.Message)
+            Exit Sub
         End Try
         OleDbConnection2.Open()
 

@@ -34,9 +34,10 @@ Public Class Form5
             ' Update and delete match every original column, so a row changed elsewhere since
             ' loading makes Update throw.
             OleDbDataAdapter1.Update(DataSet31.Slöjd)
+            MessageBox.Show("Almanackan är uppdaterad")
         Catch oEx As Exception
+            MessageBox.Show(oEx.Message)
         End Try
-        MessageBox.Show("Almanackan är uppdaterad")
 
     End Sub
 
@@ -49,9 +50,10 @@ Public Class Form5
             ' The full list is saved through the first adapter, whose insert, update and delete
             ' commands match the second's.
             OleDbDataAdapter1.Update(DataSet81.Slöjd)
+            MessageBox.Show("Almanackan är uppdaterad")
         Catch oEx As Exception
+            MessageBox.Show(oEx.Message)
         End Try
-        MessageBox.Show("Almanackan är uppdaterad")
 
     End Sub
 

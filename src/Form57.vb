@@ -22,9 +22,10 @@ Public Class Form57
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             OleDbDataAdapter1.Update(DataSet501.Elever)  'där du har sparat värdet
+            MessageBox.Show("Almanackan är uppdaterad")
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
-        MessageBox.Show("Almanackan är uppdaterad")
     End Sub
 
     Private Sub Hämta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Hämta.Click

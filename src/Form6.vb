@@ -23,11 +23,10 @@ Public Class Form6
             ' Rows are matched by Löpnummer and every original value, so a row changed in the
             ' database since it was loaded matches nothing and is not saved.
             OleDbDataAdapter1.Update(DataSet51.Rektor_1)
+            MessageBox.Show("Almanackan är uppdaterad")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
-
-        MessageBox.Show("Almanackan är uppdaterad")
     End Sub
 
     Private Sub OleDbDataAdapter2_RowUpdated(ByVal sender As Object, ByVal e As System.Data.OleDb.OleDbRowUpdatedEventArgs) Handles OleDbDataAdapter2.RowUpdated
@@ -44,11 +43,10 @@ Public Class Form6
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Try
             OleDbDataAdapter1.Update(DataSet91.Rektor_1)
+            MessageBox.Show("Almanackan är uppdaterad")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
-
-        MessageBox.Show("Almanackan är uppdaterad")
 
     End Sub
 End Class

@@ -31,10 +31,10 @@ Partial Public Class Form7
             ' Only rows changed since the last fill are sent; updates and deletes match every
             ' original column, so a row edited elsewhere in between matches nothing.
             Me.OleDbDataAdapter1.Update(Me.DataSet101.Rektor_2)
+            MessageBox.Show("Almanackan är uppdaterad")
         Catch up As Exception
-
+            MessageBox.Show(up.Message)
         End Try
-        MessageBox.Show("Almanackan är uppdaterad")
 
     End Sub
 
@@ -44,10 +44,10 @@ Partial Public Class Form7
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Try
             Me.OleDbDataAdapter2.Update(Me.DataSet111.Rektor_2)
+            MessageBox.Show("Almanackan är uppdaterad")
         Catch up As Exception
-
+            MessageBox.Show(up.Message)
         End Try
-        MessageBox.Show("Almanackan är uppdaterad")
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click

@@ -27,9 +27,10 @@ Public Class Form8
             ' Update and delete match a row only when all its original values still equal the
             ' database, so Löpnummer must stay among the filled columns.
             Me.OleDbDataAdapter2.Update(Me.DataSet151.Rektor_3)
+            MessageBox.Show("Almanackan är uppdaterad")
         Catch df As Exception
+            MessageBox.Show(df.Message)
         End Try
-        MessageBox.Show("Almanackan är uppdaterad")
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -39,9 +40,10 @@ Public Class Form8
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Try
             Me.OleDbDataAdapter1.Update(Me.DataSet141.Rektor_3)
+            MessageBox.Show("Almanackan är uppdaterad")
         Catch df As Exception
+            MessageBox.Show(df.Message)
         End Try
-        MessageBox.Show("Almanackan är uppdaterad")
     End Sub
 
 End Class

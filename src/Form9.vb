@@ -32,17 +32,19 @@ Public Class Form9
             ' A changed row is written only if its stored Löpnummer, Ansvarig, Datum and Händelse
             ' still match the loaded originals.
             OleDbDataAdapter1.Update(DataSet161.Svenska)
+            MessageBox.Show("Almanackan är uppdaterad")
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
-        MessageBox.Show("Almanackan är uppdaterad")
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
             OleDbDataAdapter2.Update(DataSet171.Svenska)
+            MessageBox.Show("Almanackan är uppdaterad")
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
-        MessageBox.Show("Almanackan är uppdaterad")
     End Sub
 
     Private Sub OleDbDataAdapter1_RowUpdated(ByVal sender As System.Object, ByVal e As System.Data.OleDb.OleDbRowUpdatedEventArgs) Handles OleDbDataAdapter1.RowUpdated

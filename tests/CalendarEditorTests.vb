@@ -12,6 +12,16 @@ Public Class CalendarEditorTests
         Return f.Controls.OfType(Of DataGrid)().OrderBy(Function(g) g.Top).Select(Function(g) CType(g.DataSource, DataTable)).ToList()
     End Function
 
+    ' The error that a save which fails shows: in a message box, or in the program's error window
+    ' when the form lets it through.
+    Private Shared Function ErrorOf(ByVal save As Button) As String
+        Try
+            Return MessageOf(AddressOf save.PerformClick)
+        Catch ex As DBConcurrencyException
+            Return ex.Message
+        End Try
+    End Function
+
     <Theory>
     <InlineData("Engelska", "Engelska")>
     <InlineData("Slöjd", "Slöjd")>
@@ -51,6 +61,15 @@ Public Class CalendarEditorTests
                      Sql("Jupiter", "SELECT Datum || ' ' || Händelse || ' ' || Ansvarig FROM [" & table & "] ORDER BY Datum"))
         Buttons(f, "Hämta")(0).PerformClick()
         Assert.Equal(3, lower.Rows.Count)
+
+        ' A row changed elsewhere since loading is not overwritten, and the save says so.
+        Sql("Jupiter", "UPDATE [" & table & "] SET Ansvarig = 'Fia'")
+        upper.Rows(0)("Händelse") = "Inställt"
+        lower.Rows(0)("Händelse") = "Inställt"
+        For Each save As Button In Buttons(f, "Spara")
+            Assert.StartsWith("Concurrency violation", ErrorOf(save))
+        Next
+        Assert.Empty(Sql("Jupiter", "SELECT Händelse FROM [" & table & "] WHERE Händelse = 'Inställt'"))
     End Sub
 
     <Fact>
@@ -64,6 +83,9 @@ Public Class CalendarEditorTests
         f.DataSet561.Data.Rows.Add(New Date(2004, 5, 1), "Backup", "Dan")
         Assert.Equal("Almanackan är uppdaterad", MessageOf(Sub() f.Button2.PerformClick()))
         Assert.Equal({"Backup Dan", "Nätverk Cia", "Skrivare Bo"}, Sql("Jupiter", "SELECT Händelse || ' ' || Ansvarig FROM Data ORDER BY Händelse"))
+        Sql("Jupiter", "UPDATE Data SET Ansvarig = 'Fia'")
+        f.DataSet561.Data.Rows(0)("Händelse") = "Inställt"
+        Assert.StartsWith("Concurrency violation", MessageOf(Sub() f.Button2.PerformClick()))
     End Sub
 
     <Fact>
@@ -75,18 +97,6 @@ Public Class CalendarEditorTests
         f.TextBox1.Text = "2004-05-01"
         f.Button1.PerformClick()
         Assert.Equal({"Rektor 1 Konferens", "Svenska Prov"}, f.DataSet571.Händelser.Rows.Cast(Of DataRow)().Select(Function(r) r("Kalender") & " " & r("Händelse")))
-    End Sub
-
-    <Fact>
-    Public Sub RowChangedSinceLoadingIsNotOverwritten()
-        Sql("Jupiter", "INSERT INTO Svenska (Datum, Händelse, Ansvarig) VALUES ('2004-05-01', 'Prov', 'Anna')")
-        Dim f As Form9 = CType(FromSubjects("Svenska"), Form9)
-        f.TextBox1.Text = "2004-05-01"
-        f.Button1.PerformClick()
-        Sql("Jupiter", "UPDATE Svenska SET Ansvarig = 'Bo'")
-        f.DataSet161.Svenska.Rows(0)("Händelse") = "Inställt"
-        MessageOf(Sub() f.Button2.PerformClick())
-        Assert.Equal({"Prov Bo"}, Sql("Jupiter", "SELECT Händelse || ' ' || Ansvarig FROM Svenska"))
     End Sub
 
 End Class

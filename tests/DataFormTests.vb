@@ -78,6 +78,9 @@ Public Class DataFormTests
         f.DataSet501.Elever.Rows.Add(Nothing, "Cia", "9A")
         Assert.Equal("Almanackan är uppdaterad", MessageOf(Sub() f.Button1.PerformClick()))
         Assert.Equal({"Anna 7A", "Bo 8B", "Cia 9A"}, Sql("Jupiter", "SELECT Elev || ' ' || Klass FROM Elever ORDER BY Elev"))
+        ' The form only adds students: a change to a stored one is not saved, and the save says so.
+        f.DataSet501.Elever.Rows(0)("Klass") = "9C"
+        Assert.NotEqual("Almanackan är uppdaterad", MessageOf(Sub() f.Button1.PerformClick()))
         f.Close()
         Dim second As Form57 = CType(FromButton(admin, "Elever"), Form57)
         second.DataSet501.Elever.Rows.Add(Nothing, "Dan", "9B")
@@ -97,6 +100,10 @@ Public Class DataFormTests
         f.TextBox3.Text = "2004-05-03"
         f.Button1.PerformClick()
         Assert.Equal({New Date(1900, 2, 8)}, Column(f.DataSet401.Frånvaro, "Frånvarotid"))
+
+        ' A row already moved can't be saved again from the lower grid, and the save says so.
+        f.DataSet491.Frånvarotemp.Rows(0)("Lektion") = "Tyska"
+        Assert.NotEqual("Frånvaron uppdaterad", MessageOf(Sub() f.Button2.PerformClick()))
     End Sub
 
     <Fact>

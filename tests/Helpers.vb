@@ -109,8 +109,11 @@ Public MustInherit Class FormTest
                 Next
             End Sub
         timer.Start()
-        action()
-        timer.Dispose()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
         Return text
     End Function
 
