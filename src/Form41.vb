@@ -28,11 +28,11 @@ Public Class Form41
     ' folder; the year files are written beside it.
     Dim Kopiafran As String = "Jupiter.mdb"
     Kopia2004 = "jupiter2004.mdb"
-    ' The copy must come before the deletes, so the year file holds the full year's rows. FileCopy
-    ' overwrites an existing year file, so clicking this button a second time replaces the saved
-    ' year with the already emptied database. FileCopy raises an error if the file is open. In
-    ' that case nothing has been deleted yet.
-    FileCopy(kopiafran, kopia2004)
+    ' The copy must come before the deletes, so the year file holds the full year's rows. File.Copy
+    ' raises an error if the year file exists already, so a second click can't replace the saved
+    ' year with the already emptied database, or if the file is open. In either case nothing has
+    ' been deleted yet.
+    System.IO.File.Copy(kopiafran, kopia2004)
 
     'Töm databasen
     OleDbConnection1.Open()
@@ -107,7 +107,7 @@ Public Class Form41
     Dim Kopia2003 As String
     Dim Kopiafran As String = "Jupiter.mdb"
     Kopia2003 = "jupiter2003.mdb"
-    FileCopy(kopiafran, kopia2003)
+    System.IO.File.Copy(kopiafran, kopia2003)
 
     'Töm databasen
     OleDbConnection1.Open()
@@ -177,7 +177,7 @@ Public Class Form41
     Dim Kopia2005 As String
     Dim Kopiafran As String = "Jupiter.mdb"
     Kopia2005 = "jupiter2005.mdb"
-    FileCopy(kopiafran, kopia2005)
+    System.IO.File.Copy(kopiafran, kopia2005)
 
     'Töm databasen
     OleDbConnection1.Open()
@@ -245,7 +245,7 @@ Public Class Form41
     Dim Kopia2006 As String
     Dim Kopiafran As String = "Jupiter.mdb"
     Kopia2006 = "jupiter2006.mdb"
-    FileCopy(kopiafran, kopia2006)
+    System.IO.File.Copy(kopiafran, kopia2006)
 
     'Töm databasen
     OleDbConnection1.Open()
@@ -313,7 +313,7 @@ Public Class Form41
     Dim Kopia2007 As String
     Dim Kopiafran As String = "Jupiter.mdb"
     Kopia2007 = "jupiter2007.mdb"
-    FileCopy(kopiafran, kopia2007)
+    System.IO.File.Copy(kopiafran, kopia2007)
 
     'Töm databasen
     OleDbConnection1.Open()
@@ -381,7 +381,7 @@ Public Class Form41
     Dim Kopia2008 As String
     Dim Kopiafran As String = "Jupiter.mdb"
     Kopia2008 = "jupiter2008.mdb"
-    FileCopy(kopiafran, kopia2008)
+    System.IO.File.Copy(kopiafran, kopia2008)
 
     'Töm databasen
     OleDbConnection1.Open()
@@ -449,7 +449,7 @@ Public Class Form41
     Dim Kopia2009 As String
     Dim Kopiafran As String = "Jupiter.mdb"
     Kopia2009 = "jupiter2009.mdb"
-    FileCopy(kopiafran, kopia2009)
+    System.IO.File.Copy(kopiafran, kopia2009)
 
     'Töm databasen
     OleDbConnection1.Open()
@@ -517,7 +517,7 @@ Public Class Form41
     Dim Kopia2010 As String
     Dim Kopiafran As String = "Jupiter.mdb"
     Kopia2010 = "jupiter2010.mdb"
-    FileCopy(kopiafran, kopia2010)
+    System.IO.File.Copy(kopiafran, kopia2010)
 
     'Töm databasen
     OleDbConnection1.Open()
@@ -585,7 +585,7 @@ Public Class Form41
     Dim Kopia2011 As String
     Dim Kopiafran As String = "Jupiter.mdb"
     Kopia2011 = "jupiter2011.mdb"
-    FileCopy(kopiafran, kopia2011)
+    System.IO.File.Copy(kopiafran, kopia2011)
 
     'Töm databasen
     OleDbConnection1.Open()
@@ -653,7 +653,7 @@ Public Class Form41
     Dim Kopia2012 As String
     Dim Kopiafran As String = "Jupiter.mdb"
     Kopia2012 = "jupiter2012.mdb"
-    FileCopy(kopiafran, kopia2012)
+    System.IO.File.Copy(kopiafran, kopia2012)
 
     'Töm databasen
     OleDbConnection1.Open()
@@ -722,7 +722,7 @@ Public Class Form41
     Dim Kopia2013 As String
     Dim Kopiafran As String = "Jupiter.mdb"
     Kopia2013 = "jupiter2013.mdb"
-    FileCopy(kopiafran, kopia2013)
+    System.IO.File.Copy(kopiafran, kopia2013)
 
     'Töm databasen
     OleDbConnection1.Open()

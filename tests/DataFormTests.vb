@@ -125,6 +125,8 @@ Public Class DataFormTests
         Next
         Dim f As Form41 = CType(FromButton(Administration(), "Byt läsår"), Form41)
         Assert.Equal("Databasen är kopierad", MessageOf(Sub() f.Button1.PerformClick()))
+        ' A second click leaves the saved year as it is instead of replacing it with the emptied database.
+        Assert.Throws(Of IO.IOException)(Sub() MessageOf(Sub() f.Button1.PerformClick()))
         For Each table As String In tables
             Assert.Empty(Sql("Jupiter", "SELECT * FROM [" & table & "]"))
             Assert.Single(Sql("jupiter2004", "SELECT * FROM [" & table & "]"))
