@@ -19,8 +19,7 @@ Partial Public Class Form2
     End Sub
 
     Private Sub LoadReport(ByVal reportName As String)
-        Dim f As New Form2
-        f.LoadReport(1)
+        Dim f As New CrystalReport1
         CrystalReportViewer1.ReportSource = f
     End Sub
 
