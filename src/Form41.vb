@@ -4,7 +4,7 @@ Imports System
 ''' <summary>
 ''' The "new school year" screen. The left-hand buttons in each column save a year and empty the
 ''' database. The buttons beside them copy a saved year back. The saves always copy the current file
-''' to jupiterYYYY.mdb and empty the same 18 tables. The restores only copy a year file back.
+''' to a new jupiterYYYY.mdb and empty the same 18 tables. The restores only copy a year file back.
 ''' </summary>
 Public Class Form41
 
