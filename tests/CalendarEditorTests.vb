@@ -1,6 +1,6 @@
 Imports System.Data
 
-' Jobs 3-19: the subject buttons, each subject's calendar editor, and the search of all activities.
+' The subject buttons, each subject's calendar editor, and the search of all activities.
 Public Class CalendarEditorTests
     Inherits FormTest
 

@@ -1,6 +1,6 @@
 Imports System.Data
 
-' The tests, absence, superuser, user and student forms (jobs 20, 21, 47, 49, 50).
+' The tests, absence, superuser, user and student forms.
 Public Class DataFormTests
     Inherits FormTest
 

@@ -1,4 +1,4 @@
-' Job 1: the login checks user and password against STAB_Databas and the trial date.
+' The login checks user and password against STAB_Databas and the trial date.
 Public Class LoginTests
     Inherits FormTest
 

@@ -1,6 +1,6 @@
 Imports System.Data
 
-' Jobs 22-46: each report window shows the rows of its own table, a class list only its class.
+' Each report window shows the rows of its own table, a class list only its class.
 Public Class ReportTests
     Inherits FormTest
 
